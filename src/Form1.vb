@@ -17,8 +17,8 @@ Public Class Form1
             If chkClassicMenu.Checked Then
                 ' An empty default value here makes Explorer show the classic menu; deleting this
                 ' key undoes it.
-                Using key2 As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Classes\CLSID\{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}\InprocServer32")
-                    key2.SetValue("", "", RegistryValueKind.String)
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Classes\CLSID\{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}\InprocServer32")
+                    key.SetValue("", "", RegistryValueKind.String)
                 End Using
             End If
 
